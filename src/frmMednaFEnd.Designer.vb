@@ -37,6 +37,7 @@ Partial Class frmMednaFEnd
         Me.Label3 = New System.Windows.Forms.Label()
         Me.tabConfig = New System.Windows.Forms.TabPage()
         Me.btnHelpMePlease = New System.Windows.Forms.Button()
+        Me.btnConfig = New System.Windows.Forms.Button()
         Me.chkHideDisclaimer = New System.Windows.Forms.CheckBox()
         Me.btnMednaConfEdit = New System.Windows.Forms.Button()
         Me.btnBrowseMednaConf = New System.Windows.Forms.Button()
@@ -183,6 +184,7 @@ Partial Class frmMednaFEnd
         'tabConfig
         '
         Me.tabConfig.Controls.Add(Me.btnHelpMePlease)
+        Me.tabConfig.Controls.Add(Me.btnConfig)
         Me.tabConfig.Controls.Add(Me.chkHideDisclaimer)
         Me.tabConfig.Controls.Add(Me.btnMednaConfEdit)
         Me.tabConfig.Controls.Add(Me.btnBrowseMednaConf)
@@ -207,6 +209,15 @@ Partial Class frmMednaFEnd
         Me.btnHelpMePlease.TabIndex = 9
         Me.btnHelpMePlease.Text = "How to setup and use this program"
         Me.btnHelpMePlease.UseVisualStyleBackColor = True
+        '
+        'btnConfig
+        '
+        Me.btnConfig.Location = New System.Drawing.Point(163, 75)
+        Me.btnConfig.Name = "btnConfig"
+        Me.btnConfig.Size = New System.Drawing.Size(256, 23)
+        Me.btnConfig.TabIndex = 10
+        Me.btnConfig.Text = "MednaFE Configuration"
+        Me.btnConfig.UseVisualStyleBackColor = True
         '
         'chkHideDisclaimer
         '
@@ -393,6 +404,7 @@ Partial Class frmMednaFEnd
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents chkHideDisclaimer As System.Windows.Forms.CheckBox
     Friend WithEvents btnHelpMePlease As System.Windows.Forms.Button
+    Friend WithEvents btnConfig As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
 
 End Class

@@ -147,6 +147,18 @@ Public Class frmMednaFEnd
         MessageBox.Show("1. Open the Config tab" + Environment.NewLine + "2. Point to your mednafen installation" + Environment.NewLine + "3. Open the Load Game tab" + Environment.NewLine + "4. Select the game you want to run" + Environment.NewLine + "5. PUSH RUN BUTTON!", "How to setup and use this program", MessageBoxButtons.OK)
     End Sub
 
+    Private Sub btnConfig_Click(sender As System.Object, e As System.EventArgs) Handles btnConfig.Click
+        ' frmConfig saves the four paths itself; the boxes then show them, so RUN uses them at once.
+        Using config As New frmConfig()
+            If config.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                tbCDPath.Text = My.Settings.CDPath
+                tbHuPath.Text = My.Settings.HuPath
+                tbMednaConf.Text = My.Settings.MednaConfPath
+                tbMednaExec.Text = My.Settings.MednaExecPath
+            End If
+        End Using
+    End Sub
+
     Private Sub btnHelpMePlease_Click(sender As System.Object, e As System.EventArgs) Handles btnHelpMePlease.Click
         helpMePlease()
     End Sub
