@@ -41,9 +41,8 @@ Public Class frmMednaFEnd
     End Sub
 
     Private Sub btnMednaConfEdit_Click(sender As System.Object, e As System.EventArgs) Handles btnMednaConfEdit.Click
-        ' EndsWith here is case-sensitive, so a name ending in ".CFG" is not opened. A match opens
-        ' with the program associated with that file type.
-        If tbMednaConf.Text.EndsWith(".cfg") Then
+        ' A name ending in ".cfg", in any case, opens with the program associated with that file type.
+        If tbMednaConf.Text.EndsWith(".cfg", StringComparison.OrdinalIgnoreCase) Then
             System.Diagnostics.Process.Start(New System.Diagnostics.ProcessStartInfo(tbMednaConf.Text))
         End If
     End Sub
@@ -113,7 +112,7 @@ Public Class frmMednaFEnd
         chkHideDisclaimer.Checked = My.Settings.HideDisclaimer
         If My.Settings.HideDisclaimer = False Then          'Show warning message if it hasn't been hidden from the user
             Dim Dresults As DialogResult
-            Dresults = MessageBox.Show("WARNING: This is a small program quickly thrown together as a community service. It was written in VisualBasic because it is quick and easy. I am not usually a VisualBasic programmer. There may be bugs. By using this program, you do so at your own risk and agree not to hold anyone but yourself responsible for any harm or misfortune that may befall you and yours. You have been warned! Enjoy!", "Disclaimer", MessageBoxButtons.OK)
+            Dresults = MessageBox.Show("WARNING: This is a small program quickly thrown together as a community service. It was written in VisualBasic because it is quick and easy. I am not usually a VisualBasic programmer. There may be bugs. By using this program, you do so at your own risk and agree not to hold anyone but yourself responsible for any harm or misfortune that may befall you and yours. You have been warned! Enjoy!", "Disclaimer", MessageBoxButtons.OKCancel)
             If Dresults = DialogResult.Cancel Then
                 End
             End If
