@@ -4,7 +4,7 @@ Imports System.IO
 ''' form closes.
 ''' </summary>
 Public Class frmMednaFEnd
-    Private Sub btnBrowse_Click(sender As System.Object, e As System.EventArgs) Handles btnBrowseMednaExec.Click
+    Private Sub btnBrowseMednaExec_Click(sender As System.Object, e As System.EventArgs) Handles btnBrowseMednaExec.Click
         ' Open File Dialog for Mednafen Executable
         Dim OpenFileDialog As New OpenFileDialog()
         With OpenFileDialog
