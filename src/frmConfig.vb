@@ -36,27 +36,27 @@ Public Class frmConfig
 
 
     Private Sub btnBrowseHuPath_Click(sender As Object, e As EventArgs) Handles btnBrowseHuPath.Click
-        Dim filePath As String = SelectPath()
-        If filePath <> "" Then
-            currentConfig.mednaHuPath = filePath
+        Dim folderPath As String = SelectPath()
+        If folderPath <> "" Then
+            currentConfig.mednaHuPath = folderPath
             txtHuPath.Text = currentConfig.mednaHuPath
             CheckStockConfig()
         End If
     End Sub
 
     Private Sub btnBrowseCDPath_Click(sender As Object, e As EventArgs) Handles btnBrowseCDPath.Click
-        Dim filePath As String = SelectPath()
-        If filePath <> "" Then
-            currentConfig.mednaCDPath = filePath
+        Dim folderPath As String = SelectPath()
+        If folderPath <> "" Then
+            currentConfig.mednaCDPath = folderPath
             txtCDPath.Text = currentConfig.mednaCDPath
             CheckStockConfig()
         End If
     End Sub
 
     Private Sub btnBrowseMednaConf_Click(sender As Object, e As EventArgs) Handles btnBrowseMednaConf.Click
-        Dim filePath As String = SelectPath()
-        If filePath <> "" Then
-            currentConfig.mednaConfPath = filePath
+        Dim folderPath As String = SelectPath()
+        If folderPath <> "" Then
+            currentConfig.mednaConfPath = folderPath
             txtMednaConfPath.Text = currentConfig.mednaConfPath
             CheckStockConfig()
         End If
@@ -80,10 +80,10 @@ Public Class frmConfig
 
 
     Private Function SelectPath() As String
-        Dim fileDialog As New FolderBrowserDialog
-        fileDialog.ShowDialog()
-        If fileDialog.SelectedPath <> "" Then
-            Return fileDialog.SelectedPath
+        Dim folderDialog As New FolderBrowserDialog
+        folderDialog.ShowDialog()
+        If folderDialog.SelectedPath <> "" Then
+            Return folderDialog.SelectedPath
         End If
         Return ""
     End Function
