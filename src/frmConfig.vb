@@ -91,12 +91,11 @@ Public Class frmConfig
     Private Sub btnChange_Click(sender As Object, e As EventArgs) Handles btnChange.Click
         ' Checks again because folders may have been removed since they were chosen.
         If CheckStockConfig() Then
-            Dim mednaSettings = My.Settings
-            mednaSettings.MednaExecPath = currentConfig.mednaExecPath
-            mednaSettings.MednaConfPath = currentConfig.mednaConfPath
-            mednaSettings.HuPath = currentConfig.mednaHuPath
-            mednaSettings.CDPath = currentConfig.mednaCDPath
-            mednaSettings.Save()
+            My.Settings.MednaExecPath = currentConfig.mednaExecPath
+            My.Settings.MednaConfPath = currentConfig.mednaConfPath
+            My.Settings.HuPath = currentConfig.mednaHuPath
+            My.Settings.CDPath = currentConfig.mednaCDPath
+            My.Settings.Save()
             ' Closes the dialog when it was opened with ShowDialog.
             Me.DialogResult = DialogResult.OK
         End If
